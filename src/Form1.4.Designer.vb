@@ -1,0 +1,67 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CHB_controllo_potenza_off As System.Windows.Forms.CheckBox
+    Friend WithEvents CHB_controllo_potenza_on As System.Windows.Forms.CheckBox
+    Friend WithEvents Lbl_controllo_potenza As System.Windows.Forms.Label
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents cmb_funz_uscita_ana As System.Windows.Forms.ComboBox
+    Friend WithEvents Lbl_funz_uscita_ana As System.Windows.Forms.Label
+    Friend WithEvents CHB_uscita_all_n_h_off As System.Windows.Forms.CheckBox
+    Friend WithEvents CHB_uscita_all_n_h_on As System.Windows.Forms.CheckBox
+    Friend WithEvents Lbl_uscita_all As System.Windows.Forms.Label
+    Friend WithEvents lbl_w_3 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents TBR_potenza_erogata As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_gradi_10 As System.Windows.Forms.Label
+    Friend WithEvents CMB_distanza_sensori As System.Windows.Forms.ComboBox
+    Friend WithEvents Lbl_distanza_sensori As System.Windows.Forms.Label
+    Friend WithEvents Lbl_rpm_5 As System.Windows.Forms.Label
+    Friend WithEvents TBR_max_spd_indietro As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_max_spd_indietro As System.Windows.Forms.Label
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents BT_play_ev As System.Windows.Forms.Button
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_v_8 As System.Windows.Forms.Label
+    Friend WithEvents TBR_pot1_ev_v As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_pot1_ev_v As System.Windows.Forms.Label
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents lbl_ki_lim_giri As System.Windows.Forms.Label
+    Friend WithEvents TB_ki_lim_giri As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_kp_lim_giri As System.Windows.Forms.Label
+    Friend WithEvents TB_kp_lim_giri As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_kdp As System.Windows.Forms.Label
+    Friend WithEvents TBR_kdp As System.Windows.Forms.TextBox
+    Friend WithEvents TB_rampa_lenta_ev As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_rampa_lenta_ev As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents CHB_inversione_direzione_ev_off As System.Windows.Forms.CheckBox
+    Friend WithEvents CHB_inversione_direzione_ev_on As System.Windows.Forms.CheckBox
+    Friend WithEvents Lbl_inversione_direzione_ev As System.Windows.Forms.Label
+    Friend WithEvents CHB_inversione_leve_ev_off As System.Windows.Forms.CheckBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents CHB_inversione_leve_ev_on As System.Windows.Forms.CheckBox
+    Friend WithEvents Lbl_inversione_leve_ev As System.Windows.Forms.Label
+    Friend WithEvents TB_soglia_pendenze As System.Windows.Forms.TextBox
+    Friend WithEvents TB_rampa_veloce_ev As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_soglia_c As System.Windows.Forms.Label
+    Friend WithEvents Lbl_vmaxl_batteriaa As System.Windows.Forms.Label
+    Friend WithEvents Lbl_rampa_veloce_ev As System.Windows.Forms.Label
+    Friend WithEvents TB_vmaxl_batteria As System.Windows.Forms.TextBox
+    Friend WithEvents TB_soglia_sup_pot_ev As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_soglia_inferiore_potenziometro As System.Windows.Forms.Label
+    Friend WithEvents Lbl_v_7 As System.Windows.Forms.Label
+    Friend WithEvents TB_soglia_inf_pot_ev As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_soglia_superiore_potenziometro As System.Windows.Forms.Label
+    Friend WithEvents Lbl_corrente_braking_H As System.Windows.Forms.Label
+    Friend WithEvents TB_corrente_braking_H As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_a_4 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_v_6 As System.Windows.Forms.Label
+
+End Class
