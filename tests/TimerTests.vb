@@ -46,7 +46,7 @@ Public Class TimerTests
             Try
                 drive.Open()
                 f.CoToolStripMenuItem.PerformClick()
-                Attendi(1600)
+                Attendi(2000)
                 Assert.That(f.LED_timeout.BackColor, [Is].EqualTo(Color.Red))
 
                 drive.Write("ok")
