@@ -19,12 +19,7 @@ Public Class ConnectTests
             f.TBR_corrente.Text = "12"
             f.PC_run_button.Text = "Ferma"
             f.CoToolStripMenuItem.PerformClick()
-            Assert.That(f.SerialPort1.IsOpen, [Is].False)
-            Assert.That(f.TBR_corrente.Text, [Is].Empty)
-            Assert.That(f.TBR_corrente.Enabled, [Is].False)
-            Assert.That(f.OpenToolStripMenuItem.Enabled, [Is].False)
-            Assert.That(f.Timer3.Enabled, [Is].False)
-            Assert.That(f.PC_run_button.Text, [Is].EqualTo("Avvia"))
+            VerificaDisconnessa(f)
         Finally
             Chiudi(f)
         End Try
@@ -50,9 +45,7 @@ Public Class ConnectTests
         Try
             Assert.That(ChiudiMessaggio(Sub() f.CoToolStripMenuItem.PerformClick()), [Is].True)
             Assert.That(Form1.connesso, [Is].EqualTo(0))
-            Assert.That(f.SerialPort1.IsOpen, [Is].False)
-            Assert.That(f.OpenToolStripMenuItem.Enabled, [Is].False)
-            Assert.That(f.TBR_corrente.Enabled, [Is].False)
+            VerificaDisconnessa(f)
         Finally
             Chiudi(f)
         End Try

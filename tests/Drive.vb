@@ -52,6 +52,18 @@ Module Drive
         Return mostrato
     End Function
 
+    ''' <summary>What azione_disconnetti leaves: port closed, fields empty and off, Open and Save off,
+    ''' Timer3 stopped, the run caption of the language in utente.ini.</summary>
+    Public Sub VerificaDisconnessa(ByVal f As Form1)
+        Assert.That(f.SerialPort1.IsOpen, [Is].False)
+        Assert.That(f.TBR_corrente.Text, [Is].Empty)
+        Assert.That(f.TBR_corrente.Enabled, [Is].False)
+        Assert.That(f.OpenToolStripMenuItem.Enabled, [Is].False)
+        Assert.That(f.SaveToolStripMenuItem.Enabled, [Is].False)
+        Assert.That(f.Timer3.Enabled, [Is].False)
+        Assert.That(f.PC_run_button.Text, [Is].EqualTo("Avvia"))
+    End Sub
+
     Public Sub Chiudi(ByVal f As Form1)
         If Form1.connesso = 1 Then f.CoToolStripMenuItem.PerformClick()
         f.Close()

@@ -7,12 +7,7 @@ Public Class StartTests
     Public Sub La_finestra_si_apre_disconnessa()
         Dim f As Form1 = ApriForm()
         Try
-            Assert.That(f.TBR_kpv.Text, [Is].Empty)
-            Assert.That(f.TBR_kpv.Enabled, [Is].False)
-            Assert.That(f.OpenToolStripMenuItem.Enabled, [Is].False)
-            Assert.That(f.SaveToolStripMenuItem.Enabled, [Is].False)
-            Assert.That(f.Timer3.Enabled, [Is].False)
-            Assert.That(f.PC_run_button.Text, [Is].EqualTo("Avvia"))
+            VerificaDisconnessa(f)
         Finally
             Chiudi(f)
         End Try
