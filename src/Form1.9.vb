@@ -179,17 +179,22 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Link watchdog: bytes from the drive reset counter_timeout and are discarded, otherwise it
-    ''' counts up to its limit. LED_timeout is green up to 10 ticks of silence, red past them.
+    ''' counts up to its limit; a port that fails, its cable pulled out, counts as the limit at once.
+    ''' LED_timeout is green up to 10 ticks of silence, red past them.
     ''' </summary>
     Private Sub Timer4_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer4.Tick
         If connesso = 0 Then Exit Sub
 
-        If SerialPort1.BytesToRead > 0 Then
-            counter_timeout = 0
-            SerialPort1.DiscardInBuffer()
-        ElseIf counter_timeout < Byte.MaxValue Then
-            counter_timeout = counter_timeout + 1
-        End If
+        Try
+            If SerialPort1.BytesToRead > 0 Then
+                counter_timeout = 0
+                SerialPort1.DiscardInBuffer()
+            ElseIf counter_timeout < Byte.MaxValue Then
+                counter_timeout = counter_timeout + 1
+            End If
+        Catch ex As System.IO.IOException
+            counter_timeout = Byte.MaxValue
+        End Try
 
         If counter_timeout > 10 Then
             LED_timeout.BackColor = System.Drawing.Color.Red

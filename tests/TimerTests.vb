@@ -59,4 +59,27 @@ Public Class TimerTests
         End Using
     End Sub
 
+    <Test>
+    Public Sub Se_il_cavo_si_stacca_il_LED_timeout_diventa_rosso_e_si_puo_disconnettere()
+        Dim cavo As Process = Process.Start("socat", "pty,raw,echo=0,link=/tmp/landetec-pc2 pty,raw,echo=0,link=/tmp/landetec-drive2")
+        Dim f As Form1 = Nothing
+        Try
+            Do Until System.IO.File.Exists("/tmp/landetec-pc2")
+                Attendi(50)
+            Loop
+            f = ApriForm(porta:="/tmp/landetec-pc2")
+            f.CoToolStripMenuItem.PerformClick()
+            cavo.Kill()
+            cavo.WaitForExit()
+            Attendi(300)
+            Assert.That(f.LED_timeout.BackColor, [Is].EqualTo(Color.Red))
+
+            f.CoToolStripMenuItem.PerformClick()
+            VerificaDisconnessa(f)
+        Finally
+            If Not cavo.HasExited Then cavo.Kill()
+            If f IsNot Nothing Then Chiudi(f)
+        End Try
+    End Sub
+
 End Class
