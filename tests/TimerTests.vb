@@ -61,6 +61,7 @@ Public Class TimerTests
 
     <Test>
     Public Sub Se_il_cavo_si_stacca_il_LED_timeout_diventa_rosso_e_si_puo_disconnettere()
+        System.IO.File.Delete("/tmp/landetec-pc2")
         Dim cavo As Process = Process.Start("socat", "pty,raw,echo=0,link=/tmp/landetec-pc2 pty,raw,echo=0,link=/tmp/landetec-drive2")
         Dim f As Form1 = Nothing
         Try
