@@ -6,7 +6,7 @@ Partial Public Class Form1
     ''' controls on, or, while connected, closes it and clears them. A port that can't be opened
     ''' shows its message and leaves the form disconnected.
     ''' </summary>
-    Private Sub CoToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CoToolStripMenuItem.Click
+    Private Sub ConnettiToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConnettiToolStripMenuItem.Click
         Try
             If connesso = 0 Then
                 SerialPort1.Open()

@@ -24,7 +24,7 @@ Partial Class Form1
         Me.OpenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SetupToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ConnettiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TabControl1 = New System.Windows.Forms.TabControl()
         Me.TabPage1 = New System.Windows.Forms.TabPage()
         Me.Lbl_2 = New System.Windows.Forms.Label()
@@ -406,9 +406,9 @@ Partial Class Form1
         Me.ToolStripMenuItem1.Text = "File"
         Me.OpenToolStripMenuItem.Text = "Apri"
         Me.SaveToolStripMenuItem.Text = "Salva"
-        Me.SetupToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CoToolStripMenuItem})
+        Me.SetupToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ConnettiToolStripMenuItem})
         Me.SetupToolStripMenuItem.Text = "Setup"
-        Me.CoToolStripMenuItem.Text = "Connetti"
+        Me.ConnettiToolStripMenuItem.Text = "Connetti"
         '
         'TabControl1
         '

@@ -69,7 +69,7 @@ Partial Public Class Form1
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
-    Friend WithEvents CoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConnettiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Lbl_scala_x As System.Windows.Forms.Label
     Friend WithEvents CMB_scala_x As System.Windows.Forms.ComboBox
     Friend WithEvents Lbl_stato_motore As System.Windows.Forms.Label

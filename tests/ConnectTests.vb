@@ -5,7 +5,7 @@ Public Class ConnectTests
     Public Sub Connetti_accende_i_controlli_e_apre_la_porta_poi_disconnetti_li_spegne()
         Dim f As Form1 = ApriForm()
         Try
-            f.CoToolStripMenuItem.PerformClick()
+            f.ConnettiToolStripMenuItem.PerformClick()
             Assert.That(f.SerialPort1.IsOpen, [Is].True)
             Assert.That(f.SerialPort1.PortName, [Is].EqualTo(PortaPc))
             Assert.That(f.TBR_corrente.Enabled, [Is].True)
@@ -18,7 +18,7 @@ Public Class ConnectTests
 
             f.TBR_corrente.Text = "12"
             f.PC_run_button.Text = "Ferma"
-            f.CoToolStripMenuItem.PerformClick()
+            f.ConnettiToolStripMenuItem.PerformClick()
             VerificaDisconnessa(f)
         Finally
             Chiudi(f)
@@ -29,7 +29,7 @@ Public Class ConnectTests
     Public Sub Admin_sblocca_i_pannelli_e_spegne_Button1_e_Button3()
         Dim f As Form1 = ApriForm(nickname:="admin")
         Try
-            f.CoToolStripMenuItem.PerformClick()
+            f.ConnettiToolStripMenuItem.PerformClick()
             Assert.That(f.Panel1.Enabled, [Is].True)
             Assert.That(f.Panel2.Enabled, [Is].True)
             Assert.That(f.Button1.Enabled, [Is].False)
@@ -43,7 +43,7 @@ Public Class ConnectTests
     Public Sub Una_porta_che_non_esiste_lascia_la_finestra_disconnessa()
         Dim f As Form1 = ApriForm(porta:="/tmp/landetec-nessuna")
         Try
-            Assert.That(ChiudiMessaggio(Sub() f.CoToolStripMenuItem.PerformClick()), [Is].True)
+            Assert.That(ChiudiMessaggio(Sub() f.ConnettiToolStripMenuItem.PerformClick()), [Is].True)
             Assert.That(Form1.connesso, [Is].EqualTo(0))
             VerificaDisconnessa(f)
         Finally

@@ -65,7 +65,7 @@ Module Drive
     End Sub
 
     Public Sub Chiudi(ByVal f As Form1)
-        If Form1.connesso = 1 Then f.CoToolStripMenuItem.PerformClick()
+        If Form1.connesso = 1 Then f.ConnettiToolStripMenuItem.PerformClick()
         f.Close()
         f.Dispose()
     End Sub

@@ -5,7 +5,7 @@ Public Class TimerTests
     Public Sub I_controlli_di_una_pagina_si_accendono_la_prima_volta_che_e_mostrata()
         Dim f As Form1 = ApriForm()
         Try
-            f.CoToolStripMenuItem.PerformClick()
+            f.ConnettiToolStripMenuItem.PerformClick()
             Attendi(300)
             Assert.That(f.TBR_kpv.Enabled, [Is].True)
             Assert.That(f.PC_run_button.Enabled, [Is].False)
@@ -30,7 +30,7 @@ Public Class TimerTests
     Public Sub Il_setpoint_segue_la_velocita_target()
         Dim f As Form1 = ApriForm()
         Try
-            f.CoToolStripMenuItem.PerformClick()
+            f.ConnettiToolStripMenuItem.PerformClick()
             f.NUD_target_vel.Value = 1500
             Attendi(300)
             Assert.That(f.TB_setp_vel.Text, [Is].EqualTo("1500"))
@@ -45,7 +45,7 @@ Public Class TimerTests
         Using drive As New System.IO.Ports.SerialPort(PortaDrive)
             Try
                 drive.Open()
-                f.CoToolStripMenuItem.PerformClick()
+                f.ConnettiToolStripMenuItem.PerformClick()
                 Attendi(2000)
                 Assert.That(f.LED_timeout.BackColor, [Is].EqualTo(Color.Red))
 
@@ -69,13 +69,13 @@ Public Class TimerTests
                 Attendi(50)
             Loop
             f = ApriForm(porta:="/tmp/landetec-pc2")
-            f.CoToolStripMenuItem.PerformClick()
+            f.ConnettiToolStripMenuItem.PerformClick()
             cavo.Kill()
             cavo.WaitForExit()
             Attendi(300)
             Assert.That(f.LED_timeout.BackColor, [Is].EqualTo(Color.Red))
 
-            f.CoToolStripMenuItem.PerformClick()
+            f.ConnettiToolStripMenuItem.PerformClick()
             VerificaDisconnessa(f)
         Finally
             If Not cavo.HasExited Then cavo.Kill()
