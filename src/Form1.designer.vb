@@ -1959,7 +1959,7 @@ Partial Class Form1
     Friend WithEvents TB_soglia_pendenze As System.Windows.Forms.TextBox
     Friend WithEvents TB_rampa_veloce_ev As System.Windows.Forms.TextBox
     Friend WithEvents Lbl_soglia_c As System.Windows.Forms.Label
-    Friend WithEvents Lbl_vmaxl_batteriaa As System.Windows.Forms.Label
+    Friend WithEvents Lbl_vmaxl_batteria As System.Windows.Forms.Label
     Friend WithEvents Lbl_rampa_veloce_ev As System.Windows.Forms.Label
     Friend WithEvents TB_vmaxl_batteria As System.Windows.Forms.TextBox
     Friend WithEvents TB_soglia_sup_pot_ev As System.Windows.Forms.TextBox
@@ -2003,7 +2003,7 @@ Partial Class Form1
     Friend WithEvents TB_potenza_max_ev As System.Windows.Forms.TextBox
     Friend WithEvents Label56 As System.Windows.Forms.Label
     Friend WithEvents Label55 As System.Windows.Forms.Label
-    Friend WithEvents Lbl_vmaxh_batteriaa As System.Windows.Forms.Label
+    Friend WithEvents Lbl_vmaxh_batteria As System.Windows.Forms.Label
     Friend WithEvents TB_vmaxh_batteria As System.Windows.Forms.TextBox
     Friend WithEvents Label58 As System.Windows.Forms.Label
     Friend WithEvents LED_stallo As Microsoft.VisualBasic.PowerPacks.OvalShape
